@@ -1,0 +1,383 @@
+Public Class Movie_SK
+    Dim Count As Integer
+    Dim form1 As Object
+
+    Private Sub Movie_SK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+
+        ' After loading, a blank record is added so the form opens ready for a new entry.
+        Me.Movie_SKBindingSource.AddNew()
+        MovieCounter.Start()
+
+        SearchComboBox.SelectedItem = "Name"
+        ' Column 1 is the Year column, so the list is shown oldest first.
+        Movie_SKDataGridView.Sort(Movie_SKDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
+
+    End Sub
+
+    Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
+        Me.Movie_SKBindingSource.RemoveCurrent()
+    End Sub
+
+    Private Sub AddNewButton_Click(sender As Object, e As EventArgs) Handles AddNewButton.Click
+        Me.Movie_SKBindingSource.AddNew()
+    End Sub
+
+    Private Sub SaveButton_Click(sender As Object, e As EventArgs) Handles SaveButton.Click
+        Try
+            ' EndEdit commits the value still being typed into the bound controls; without it
+            ' Update does not send that edit.
+            Movie_SKBindingSource.EndEdit()
+            Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)
+        Catch ex As Exception
+            MessageBox.Show("Check you the input boxes! ")
+        End Try
+    End Sub
+
+    Private Sub AddNewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddNewToolStripMenuItem.Click
+        Me.Movie_SKBindingSource.AddNew()
+    End Sub
+
+    Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
+        Try
+            Movie_SKBindingSource.EndEdit()
+            Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)
+        Catch ex As Exception
+            MessageBox.Show("Check you the input boxes! ")
+        End Try
+    End Sub
+
+    Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
+        Me.Movie_SKBindingSource.RemoveCurrent()
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        ' AbortRetryIgnore (2) plus OkCancel (1) adds up to 3, which is YesNoCancel, so the result
+        ' is checked against Yes and No, and Cancel leaves the form open.
+        Dim result As Integer = MsgBox("Do you want to Save your work?                                                                ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Movie SK")
+        If result = MsgBoxResult.Yes Then
+
+            Try
+                Movie_SKBindingSource.EndEdit()
+                Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)
+            Catch ex As Exception
+                MessageBox.Show("Check you the input boxes! ")
+            End Try
+            ' The form closes even when the save above failed.
+            Me.Close()
+        ElseIf result = MsgBoxResult.No Then
+            Me.Close()
+        Else
+            'nothing.
+        End If
+    End Sub
+
+    Private Sub MovieCounter_Tick(sender As Object, e As EventArgs) Handles MovieCounter.Tick
+        ' Count is read only when the timer ticks, and it includes a row just added by AddNew that
+        ' has not been saved.
+        Count = Movie_SKBindingSource.Count
+    End Sub
+
+    Private Sub NumberOfMoviesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NumberOfMoviesToolStripMenuItem.Click
+        MsgBox("There are " + Count.ToString + " movies in the list.                            ", MsgBoxStyle.Information, "Number of Movies")
+    End Sub
+
+    Private Sub SearchTextBox_Enter(sender As Object, e As EventArgs) Handles SearchTextBox.Enter
+        If SearchTextBox.Text = "Search" Or SearchTextBox.Text = "" Then
+            SearchTextBox.Clear()
+            SearchTextBox.ForeColor = System.Drawing.SystemColors.WindowText
+        Else
+            ' nothing..
+        End If
+
+    End Sub
+    Private Sub SearchTextBox_Leave(sender As Object, e As EventArgs) Handles SearchTextBox.Leave
+        If SearchTextBox.Text = "" Or SearchTextBox.Text = "Search" Then
+            ' Setting the text fires TextChanged with the placeholder word, so the Fill below has
+            ' to come after it to show the full list again.
+            SearchTextBox.Text = "Search"
+            SearchTextBox.ForeColor = System.Drawing.SystemColors.WindowFrame
+
+            ' ClearBeforeFill is set, so every Fill and every search query replaces the table
+            ' contents, and edits that have not been saved are dropped.
+            Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+            Me.Movie_SKBindingSource.AddNew()
+            Movie_SKDataGridView.Sort(Movie_SKDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
+        Else
+            ' nothing..
+        End If
+
+    End Sub
+
+    Private Sub SearchTextBox_TextChanged(sender As Object, e As EventArgs) Handles SearchTextBox.TextChanged
+
+        If SearchComboBox.SelectedItem = "Name" Then
+
+
+            Try
+                Me.Movie_SKTableAdapter.Name(Me.Movie_SKDataSet.Movie_SK, SearchTextBox.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        ElseIf SearchComboBox.SelectedItem = "Year" Then
+
+            Try
+                Me.Movie_SKTableAdapter.Year(Me.Movie_SKDataSet.Movie_SK, SearchTextBox.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        ElseIf SearchComboBox.SelectedItem = "Time" Then
+
+            Try
+                Me.Movie_SKTableAdapter.Time(Me.Movie_SKDataSet.Movie_SK, SearchTextBox.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        ElseIf SearchComboBox.SelectedItem = "IMDb Rating" Then
+
+            Try
+                Me.Movie_SKTableAdapter.IMDb_Rating(Me.Movie_SKDataSet.Movie_SK, SearchTextBox.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        ElseIf SearchComboBox.SelectedItem = "Rotten Tomatoes" Then
+
+            Try
+                Me.Movie_SKTableAdapter.Rotten_Tomatoes(Me.Movie_SKDataSet.Movie_SK, SearchTextBox.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        End If
+
+        ' Clearing the search box brings back the full list, a blank record and the sort by year,
+        ' the same as at load.
+        If SearchTextBox.Text = "" Then
+            Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+            Me.Movie_SKBindingSource.AddNew()
+            Movie_SKDataGridView.Sort(Movie_SKDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
+        End If
+
+    End Sub
+
+    Private Sub SearchComboBox_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SearchComboBox.SelectedIndexChanged
+        If SearchComboBox.SelectedItem = "Watched" Then
+            SearchTextBox.Visible = False
+            SearchCB1.Visible = False
+            SearchCheckBox.Visible = True
+
+        ElseIf SearchComboBox.SelectedItem = "Quality" Then
+            SearchTextBox.Visible = False
+            SearchCB1.Visible = True
+            SearchCheckBox.Visible = False
+            ' The list is cleared first so that switching between Quality and Like or Love does
+            ' not pile up items. The empty item lets the user pick a blank value.
+            SearchCB1.Items.Clear()
+            SearchCB1.Items.AddRange(New String() {"1080p", "3D1080p", "720p", ""})
+
+        ElseIf SearchComboBox.SelectedItem = "Like or Love" Then
+            SearchTextBox.Visible = False
+            SearchCB1.Visible = True
+            SearchCheckBox.Visible = False
+            SearchCB1.Items.Clear()
+            SearchCB1.Items.AddRange(New String() {"Like", "Love", ""})
+
+        Else
+            SearchTextBox.Visible = True
+            SearchCB1.Visible = False
+            SearchCheckBox.Visible = False
+
+        End If
+    End Sub
+
+    Private Sub SearchCB1_SelectedIndexChanged(sender As Object, e As EventArgs) Handles SearchCB1.SelectedIndexChanged
+
+        If SearchComboBox.SelectedItem = "Quality" Then
+            Try
+                Me.Movie_SKTableAdapter.Quality(Me.Movie_SKDataSet.Movie_SK, SearchCB1.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+
+        ElseIf SearchComboBox.SelectedItem = "Like or Love" Then
+            Try
+                Me.Movie_SKTableAdapter.Like_or_Love(Me.Movie_SKDataSet.Movie_SK, SearchCB1.Text)
+            Catch ex As Exception
+                MessageBox.Show(ex.Message)
+            End Try
+
+        End If
+    End Sub
+
+    Private Sub SearchCheckBox_CheckedChanged(sender As Object, e As EventArgs) Handles SearchCheckBox.CheckedChanged
+        Dim watched As Boolean
+
+        If SearchCheckBox.Checked = True Then
+            watched = True
+        Else : watched = False
+        End If
+
+        Try
+            Me.Movie_SKTableAdapter.Watched(Me.Movie_SKDataSet.Movie_SK, watched)
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
+
+
+    End Sub
+
+    Private Sub FullToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FullToolStripMenuItem.Click
+        Me.Size = New System.Drawing.Size(1036, 368)
+        Me.MinimumSize = New System.Drawing.Size(669, 368)
+
+        NewGroupBox.Size = New System.Drawing.Size(362, 290)
+        NewGroupBox.Size = New System.Drawing.Size(362, Me.Size.Height - 78)
+
+        ' With the form at 1036 x 368, the search box comes to 627 x 290, the same as its designer
+        ' size.
+        SearchGroupBox.Size = New System.Drawing.Size(Me.Size.Width - 409, Me.Size.Height - 78)
+
+        SearchGroupBox.Location = New System.Drawing.Point(380, 27)
+
+        NewGroupBox.Visible = True
+        SearchGroupBox.Visible = True
+
+        NewGroupBox.Anchor = AnchorStyles.Top + AnchorStyles.Bottom + AnchorStyles.Left
+
+    End Sub
+
+    Private Sub SearchToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SearchToolStripMenuItem.Click
+        Me.Size = New System.Drawing.Size(667, 412)
+        Me.MinimumSize = New System.Drawing.Size(667, 204)
+
+        ' At 667 x 412 this gives 627 x 334.
+        SearchGroupBox.Size = New System.Drawing.Size(Me.Size.Width - 40, Me.Size.Height - 78)
+        SearchGroupBox.Location = New System.Drawing.Point(12, 27)
+
+
+        NewGroupBox.Visible = False
+        SearchGroupBox.Visible = True
+    End Sub
+
+    Private Sub EditToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles EditToolStripMenuItem.Click
+        Me.MinimumSize = New System.Drawing.Size(402, 368)
+        ' The box is sized from the current form size before the form shrinks. Because it is
+        ' anchored on all four sides, it shrinks with the form to 362 x 290 at 402 x 368.
+        NewGroupBox.Size = New System.Drawing.Size(Me.Size.Width - 40, Me.Size.Height - 78)
+
+        SearchGroupBox.Location = New System.Drawing.Point(380, 27)
+
+        NewGroupBox.Visible = True
+        SearchGroupBox.Visible = False
+
+        NewGroupBox.Anchor = AnchorStyles.Top + AnchorStyles.Bottom + AnchorStyles.Left + AnchorStyles.Right
+
+        Me.Size = New System.Drawing.Size(402, 368)
+
+    End Sub
+
+    Private Sub AboutMovieSKToolStripMenuItem_Cleck(sender As Object, e As EventArgs) Handles AboutMovieSKToolStripMenuItem.Click
+        AboutBox.Show()
+    End Sub
+
+    Private Sub viewhelptoolstripmenuitem_click(sender As Object, e As EventArgs) Handles ViewHelpToolStripMenuItem.Click
+        Help.Show()
+    End Sub
+
+    Private Sub ExportAstTxtToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExportAstTxtToolStripMenuItem.Click
+
+        ' The default name uses hour, day, month and two-digit year, so two exports in the same
+        ' hour suggest the same file, and the second one appends to it.
+        Dim dateandtime As String = DateTime.Now.ToString("HH.dd.MM.yy")
+        SaveFileDialogExport.FileName = "Movie SK " + dateandtime
+        SaveFileDialogExport.Filter = "txt files (*.txt)|*.txt"
+        SaveFileDialogExport.FilterIndex = 2
+        SaveFileDialogExport.RestoreDirectory = True
+
+        SaveFileDialogExport.ShowDialog()
+
+
+    End Sub
+
+    ''' <summary>
+    ''' Opening the file with append set to True means choosing an existing file adds a new block to
+    ''' its end rather than replacing it.
+    ''' </summary>
+    Private Sub SaveFileDialogExport_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialogExport.FileOk
+        Dim filename As String = SaveFileDialogExport.FileName
+        Dim sw As New System.IO.StreamWriter(SaveFileDialogExport.FileName, True)
+
+        sw.WriteLine("")
+        sw.WriteLine("----------------------------------------------------------- Movie SK ------------------------------------------------------------")
+        sw.WriteLine("")
+        sw.WriteLine(" Name" + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + "| Year" + vbTab + "| Time" + vbTab + vbTab + "|Quality|Watched|Like or|" + " IMDb" + vbTab + "|Rotten" + vbTab + "|" + vbCrLf + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + "  Love" + vbTab + " Rating " + " Tomatoes")
+
+        Try
+            ' The loop stops at Rows.Count - 2 and so leaves out the last grid row, which is the
+            ' blank new-row line while the grid allows adding rows.
+            For i As Integer = 0 To Movie_SKDataGridView.Rows.Count - 2
+
+
+                For j As Integer = 0 To Movie_SKDataGridView.Columns.Count - 1
+
+
+                    Dim n As Integer = 0
+                    Dim str As String
+                    ' Only the Name cell decides whether a row is written, so a row with an empty
+                    ' name produces no cells and no separator line.
+                    str = Movie_SKDataGridView.Item(0, i).Value.ToString
+                    Dim len As Integer = str.Length
+
+                    If (str <> "") Then
+
+                        ' Names shorter than 60 characters are padded to 60, so "Alien" (5) gets
+                        ' 55 trailing spaces and the "|" columns line up.
+                        If j = 0 And len < 60 Then
+                            n = (60 - len)
+                        End If
+
+                        ' "3D1080p" is 7 characters, so a leading space and a tab would push it
+                        ' past the 8-wide column; it is written bare so its "|" lands where the
+                        ' others do.
+                        If (Movie_SKDataGridView.Rows(i).Cells(j).Value.ToString = "3D1080p") Then
+
+                            sw.Write(Movie_SKDataGridView.Rows(i).Cells(j).Value.ToString + "|")
+
+                        Else
+
+                            sw.Write(Space(1) + Movie_SKDataGridView.Rows(i).Cells(j).Value.ToString + Space(n) + vbTab + "|")
+
+                        End If
+                    Else : 'Do nothing..
+                    End If
+
+                Next
+                ' executed only for not empty lines, test it before you change the code in this event.
+                If Movie_SKDataGridView.Item(0, i).Value.ToString <> "" Then
+
+                    sw.WriteLine("")
+                    sw.WriteLine("----------------------------------------------------------------|-------|---------------|-------|-------|-------|-------|-------|")
+                Else : ' doing nothing .. 
+                End If
+
+            Next
+
+        Catch ex As Exception
+            ' On an error the message is also written into the file, and the footer below is still
+            ' written before the file is closed.
+            MessageBox.Show("Data Exported Error!" + vbCrLf + ex.Message)
+            sw.WriteLine("")
+            sw.WriteLine("###############-----" + ex.Message + "-----###############")
+        End Try
+
+        sw.WriteLine("")
+        sw.WriteLine("----------------------------------------------------------- Movie SK ------------------------------------------------------------")
+        sw.Close()
+    End Sub
+
+End Class
