@@ -87,6 +87,7 @@ Partial Class Help
         Me.TreeView1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TreeView1.Location = New System.Drawing.Point(0, 0)
         Me.TreeView1.Name = "TreeView1"
+        Me.TreeView1.ShowNodeToolTips = True
         TreeNode1.Name = "Add newD"
         TreeNode1.Text = "Add new movies to your list. Ctrl+Shift+N"
         TreeNode1.ToolTipText = "Add new movies to your list. Ctrl+Shift+N"

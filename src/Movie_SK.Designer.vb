@@ -177,6 +177,9 @@ Partial Class Movie_SK
         Me.Movie_SKDataGridView.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
             Or System.Windows.Forms.AnchorStyles.Left) _
             Or System.Windows.Forms.AnchorStyles.Right, System.Windows.Forms.AnchorStyles)
+        ' Mono's DataGridView dies in its own new-row line (OnUserAddedRow) when the form's Load adds
+        ' a record and sorts, so the grid has no new-row line; the New panel adds the movies.
+        Me.Movie_SKDataGridView.AllowUserToAddRows = False
         Me.Movie_SKDataGridView.AutoGenerateColumns = False
         Me.Movie_SKDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Movie_SKDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3, Me.DataGridViewTextBoxColumn4, Me.DataGridViewCheckBoxColumn1, Me.DataGridViewTextBoxColumn5, Me.DataGridViewTextBoxColumn6, Me.DataGridViewTextBoxColumn7})
@@ -363,6 +366,7 @@ Partial Class Movie_SK
         '
         'WatchedCheckBox
         '
+        Me.WatchedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Movie_SKBindingSource, "Watched", True))
         Me.WatchedCheckBox.Location = New System.Drawing.Point(120, 144)
         Me.WatchedCheckBox.Name = "WatchedCheckBox"
         Me.WatchedCheckBox.Size = New System.Drawing.Size(104, 24)

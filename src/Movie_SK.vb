@@ -4,6 +4,11 @@ Public Class Movie_SK
 
     Private Sub Movie_SK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+        For Each box As Control In NewGroupBox.Controls
+            For Each boxBinding As Binding In box.DataBindings
+                AddHandler boxBinding.Parse, AddressOf EmptyBox_Parse
+            Next
+        Next
 
         ' After loading, a blank record is added so the form opens ready for a new entry.
         Me.Movie_SKBindingSource.AddNew()
@@ -15,11 +20,43 @@ Public Class Movie_SK
 
     End Sub
 
+    ' Mono's CurrencyManager follows neither the record that AddNew adds nor a record that the sort
+    ' by year moves, so the position is set here and the New panel shows the record it edits. When
+    ' an added record is committed, Mono's grid adds a second, unbound row for it; its rows are
+    ' rebuilt once the commit is over.
+    Private Sub Movie_SKBindingSource_ListChanged(sender As Object, e As System.ComponentModel.ListChangedEventArgs) Handles Movie_SKBindingSource.ListChanged
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded Then
+            If Not Movie_SKBindingSource(e.NewIndex).IsNew Then BeginInvoke(New MethodInvoker(Sub() Movie_SKBindingSource.ResetBindings(False)))
+            Movie_SKBindingSource.Position = e.NewIndex
+        ElseIf e.ListChangedType = System.ComponentModel.ListChangedType.ItemMoved AndAlso e.OldIndex = Movie_SKBindingSource.Position Then
+            Movie_SKBindingSource.Position = e.NewIndex
+        End If
+    End Sub
+
+    ' A blank record that AddNew made and the user never filled is dropped when it is left (Add New,
+    ' Exit, another row picked in the grid) instead of being committed, where its empty required
+    ' columns would make every Save fail. The grid's MouseDown comes before the grid moves.
+    Private Sub DropBlankRecord()
+        Dim record As DataRowView = Movie_SKBindingSource.Current
+        If record IsNot Nothing AndAlso record.IsNew AndAlso record.Row.ItemArray.Skip(1).All(Function(value) IsDBNull(value) OrElse False.Equals(value)) Then Movie_SKBindingSource.CancelEdit()
+    End Sub
+
+    Private Sub Movie_SKDataGridView_MouseDown(sender As Object, e As MouseEventArgs) Handles Movie_SKDataGridView.MouseDown
+        If Movie_SKDataGridView.HitTest(e.X, e.Y).RowIndex <> Movie_SKBindingSource.Position Then DropBlankRecord()
+    End Sub
+
+    ' Mono's Binding writes an empty box as "" (the Time box as " :  :") and cannot leave an empty
+    ' Year box; an empty box is no value, so the required columns refuse it on Save.
+    Private Sub EmptyBox_Parse(sender As Object, e As ConvertEventArgs)
+        If e.Value.ToString.Trim(" "c, ":"c) = "" Then e.Value = DBNull.Value
+    End Sub
+
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
         Me.Movie_SKBindingSource.RemoveCurrent()
     End Sub
 
     Private Sub AddNewButton_Click(sender As Object, e As EventArgs) Handles AddNewButton.Click
+        DropBlankRecord()
         Me.Movie_SKBindingSource.AddNew()
     End Sub
 
@@ -35,6 +72,7 @@ Public Class Movie_SK
     End Sub
 
     Private Sub AddNewToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AddNewToolStripMenuItem.Click
+        DropBlankRecord()
         Me.Movie_SKBindingSource.AddNew()
     End Sub
 
@@ -57,14 +95,15 @@ Public Class Movie_SK
         Dim result As Integer = MsgBox("Do you want to Save your work?                                                                ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Movie SK")
         If result = MsgBoxResult.Yes Then
 
+            ' The form closes only when the save succeeded, so that the user can check the boxes.
             Try
+                DropBlankRecord()
                 Movie_SKBindingSource.EndEdit()
                 Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)
+                Me.Close()
             Catch ex As Exception
                 MessageBox.Show("Check you the input boxes! ")
             End Try
-            ' The form closes even when the save above failed.
-            Me.Close()
         ElseIf result = MsgBoxResult.No Then
             Me.Close()
         Else
@@ -73,9 +112,9 @@ Public Class Movie_SK
     End Sub
 
     Private Sub MovieCounter_Tick(sender As Object, e As EventArgs) Handles MovieCounter.Tick
-        ' Count is read only when the timer ticks, and it includes a row just added by AddNew that
-        ' has not been saved.
-        Count = Movie_SKBindingSource.Count
+        ' Count is read only when the timer ticks. The table's rows are counted: the blank record
+        ' that AddNew adds is in the list but is no movie until it is committed.
+        Count = Movie_SKDataSet.Movie_SK.Select().Length
     End Sub
 
     Private Sub NumberOfMoviesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles NumberOfMoviesToolStripMenuItem.Click
@@ -318,9 +357,9 @@ Public Class Movie_SK
         sw.WriteLine(" Name" + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + "| Year" + vbTab + "| Time" + vbTab + vbTab + "|Quality|Watched|Like or|" + " IMDb" + vbTab + "|Rotten" + vbTab + "|" + vbCrLf + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + vbTab + "  Love" + vbTab + " Rating " + " Tomatoes")
 
         Try
-            ' The loop stops at Rows.Count - 2 and so leaves out the last grid row, which is the
-            ' blank new-row line while the grid allows adding rows.
-            For i As Integer = 0 To Movie_SKDataGridView.Rows.Count - 2
+            ' The grid has no new-row line (see AllowUserToAddRows), so the loop goes to the last row;
+            ' the blank record that AddNew adds has no name and is left out below.
+            For i As Integer = 0 To Movie_SKDataGridView.Rows.Count - 1
 
 
                 For j As Integer = 0 To Movie_SKDataGridView.Columns.Count - 1
