@@ -366,6 +366,8 @@ Partial Class Movie_SK
         '
         'WatchedCheckBox
         '
+        ' Checked rather than CheckState: Mono's Binding cannot turn the Boolean column into a
+        ' CheckState, and the window then lists no movies.
         Me.WatchedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.Movie_SKBindingSource, "Watched", True))
         Me.WatchedCheckBox.Location = New System.Drawing.Point(120, 144)
         Me.WatchedCheckBox.Name = "WatchedCheckBox"

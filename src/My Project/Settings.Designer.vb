@@ -1,7 +1,7 @@
 Namespace My
 
     ' The program's settings: the connection string of the movie database, a SQLite file in the
-    ' program's folder ("|DataDirectory|") unless the config file or AppDomain's DataDirectory points elsewhere.
+    ' program's folder ("|DataDirectory|"); the program's .exe.config can point it elsewhere.
     Partial Friend NotInheritable Class MySettings
         Inherits Global.System.Configuration.ApplicationSettingsBase
 
@@ -14,7 +14,6 @@ Namespace My
         End Property
 
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),
-         Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),
          Global.System.Configuration.DefaultSettingValueAttribute("Data Source=|DataDirectory|/Movie_SK.db")>
         Public ReadOnly Property Movie_SKConnectionString() As String
             Get
