@@ -52,7 +52,11 @@ Public Class Movie_SK
     End Sub
 
     Private Sub DeleteButton_Click(sender As Object, e As EventArgs) Handles DeleteButton.Click
+        ' Before the row goes, Mono's grid sets the position to the next row's index, which then
+        ' holds the movie after that one; putting it back keeps the New panel on the grid's movie.
+        Dim position As Integer = Movie_SKBindingSource.Position
         Me.Movie_SKBindingSource.RemoveCurrent()
+        Movie_SKBindingSource.Position = position
     End Sub
 
     Private Sub AddNewButton_Click(sender As Object, e As EventArgs) Handles AddNewButton.Click
@@ -78,6 +82,9 @@ Public Class Movie_SK
 
     Private Sub SaveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SaveToolStripMenuItem.Click
         Try
+            ' A menu item takes no focus, and Mono's EndEdit reads no bound box (its Validate does
+            ' nothing): ValidateChildren makes every box write its value, the focused one too.
+            Me.ValidateChildren()
             Movie_SKBindingSource.EndEdit()
             Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)
         Catch ex As Exception
@@ -86,7 +93,9 @@ Public Class Movie_SK
     End Sub
 
     Private Sub DeleteToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteToolStripMenuItem.Click
+        Dim position As Integer = Movie_SKBindingSource.Position
         Me.Movie_SKBindingSource.RemoveCurrent()
+        Movie_SKBindingSource.Position = position
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
@@ -97,6 +106,8 @@ Public Class Movie_SK
 
             ' The form closes only when the save succeeded, so that the user can check the boxes.
             Try
+                ' As in Save, every box is written first, so that a typed record is not taken as blank.
+                Me.ValidateChildren()
                 DropBlankRecord()
                 Movie_SKBindingSource.EndEdit()
                 Movie_SKTableAdapter.Update(Movie_SKDataSet.Movie_SK)

@@ -91,14 +91,17 @@ Public Class Movie_SKTests
     End Sub
 
     <Fact>
-    Public Sub DeleteMovie_AndSave_RemovesItFromTheDatabase()
-        NewDatabase(Zulu, Alien)
+    Public Sub DeleteMovie_TheGridAndTheNewPanelStayOnTheNextMovie_AndSaveRemovesIt()
+        NewDatabase(Zulu, Alien, {"Ran", 1985, "2:42:00", "1080p", False, "Like", "8.2", Nothing}, {"Heat", 1995, "2:50:00", "1080p", True, Nothing, "8.3", "87%"})
         Using window As Movie_SK = OpenMainWindow()
             Pick(window, "Alien")
-            window.DeleteToolStripMenuItem.PerformClick()
+            window.DeleteButton.PerformClick()
+            Application.DoEvents()
+            Assert.Equal({"Ran", "Ran"}, {window.Movie_SKDataGridView.CurrentRow.Cells(0).Value, window.NameTextBox.Text})
 
+            window.DeleteToolStripMenuItem.PerformClick()
             Assert.Empty(Answering(AddressOf window.SaveButton.PerformClick, "OK"))
-            Assert.Equal({"Zulu|1964|2:18:00|1080p|True|Love|7.7|95%"}, StoredMovies())
+            Assert.Equal({"Heat|1995|2:50:00|1080p|True||8.3|87%", "Zulu|1964|2:18:00|1080p|True|Love|7.7|95%"}, StoredMovies())
         End Using
     End Sub
 
@@ -202,6 +205,25 @@ Public Class Movie_SKTests
         window = OpenMainWindow()
         Assert.Empty(Answering(AddressOf window.ExitToolStripMenuItem.PerformClick, "Yes").Skip(1))
         Assert.True(window.IsDisposed)
+    End Sub
+
+    <Fact>
+    Public Sub SaveAndExitYes_FromTheMenu_TakeTheValueStillInTheFocusedBox()
+        NewDatabase(Zulu)
+        Using window As Movie_SK = OpenMainWindow()
+            ' The boxes are typed into and keep the focus: no binding writes them before the menu item.
+            Pick(window, "Zulu")
+            window.Rotten_TomatoesTextBox.Focus()
+            window.Rotten_TomatoesTextBox.Text = "100%"
+            Assert.Empty(Answering(AddressOf window.SaveToolStripMenuItem.PerformClick, "OK"))
+            Assert.Equal({"Zulu|1964|2:18:00|1080p|True|Love|7.7|100%"}, StoredMovies())
+
+            window.AddNewToolStripMenuItem.PerformClick()
+            window.NameTextBox.Focus()
+            window.NameTextBox.Text = "Alien"
+            Assert.Equal("Check you the input boxes! ", Answering(AddressOf window.ExitToolStripMenuItem.PerformClick, "Yes", "OK").Last())
+            Assert.False(window.IsDisposed)
+        End Using
     End Sub
 
     <Fact>
