@@ -143,14 +143,16 @@ Public Class Movie_SK
     End Sub
     Private Sub SearchTextBox_Leave(sender As Object, e As EventArgs) Handles SearchTextBox.Leave
         If SearchTextBox.Text = "" Or SearchTextBox.Text = "Search" Then
+            Dim edits As DataTable = Me.Movie_SKDataSet.Movie_SK.GetChanges()
             ' Setting the text fires TextChanged with the placeholder word, so the Fill below has
             ' to come after it to show the full list again.
             SearchTextBox.Text = "Search"
             SearchTextBox.ForeColor = System.Drawing.SystemColors.WindowFrame
 
             ' ClearBeforeFill is set, so every Fill and every search query replaces the table
-            ' contents, and edits that have not been saved are dropped.
+            ' contents; the edits that have not been saved, kept aside above, go back into the full list.
             Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+            If edits IsNot Nothing Then Me.Movie_SKDataSet.Movie_SK.Merge(edits)
             Me.Movie_SKBindingSource.AddNew()
             Movie_SKDataGridView.Sort(Movie_SKDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
         Else
@@ -160,6 +162,11 @@ Public Class Movie_SK
     End Sub
 
     Private Sub SearchTextBox_TextChanged(sender As Object, e As EventArgs) Handles SearchTextBox.TextChanged
+        ' A record typed into the New panel is committed, as Add New does, so that it is kept aside
+        ' with the other edits not yet saved for the full list below.
+        DropBlankRecord()
+        Movie_SKBindingSource.EndEdit()
+        Dim edits As DataTable = Me.Movie_SKDataSet.Movie_SK.GetChanges()
 
         If SearchComboBox.SelectedItem = "Name" Then
 
@@ -205,9 +212,10 @@ Public Class Movie_SK
         End If
 
         ' Clearing the search box brings back the full list, a blank record and the sort by year,
-        ' the same as at load.
+        ' the same as at load, with the edits not yet saved (entering the box clears it).
         If SearchTextBox.Text = "" Then
             Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
+            If edits IsNot Nothing Then Me.Movie_SKDataSet.Movie_SK.Merge(edits)
             Me.Movie_SKBindingSource.AddNew()
             Movie_SKDataGridView.Sort(Movie_SKDataGridView.Columns(1), System.ComponentModel.ListSortDirection.Ascending)
         End If

@@ -130,6 +130,27 @@ Public Class Movie_SKTests
     End Sub
 
     <Fact>
+    Public Sub Search_EnteredAndLeftEmpty_KeepsTheEditsNotYetSaved()
+        NewDatabase(Zulu, Alien)
+        Using window As Movie_SK = OpenMainWindow()
+            Pick(window, "Zulu")
+            window.DeleteButton.PerformClick()
+            Pick(window, "Alien")
+            TypeInto(window.IMDb_RatingTextBox, "8.6")
+            window.AddNewButton.PerformClick()
+            FillNewPanel(window, "Heat", "1995")
+
+            window.SearchTextBox.Focus()
+            window.NameTextBox.Focus()
+            Assert.Equal("Search", window.SearchTextBox.Text)
+            Assert.Equal({"Alien", "Heat", ""}, ListedNames(window))
+            Pick(window, "Alien")
+            Assert.Empty(Answering(AddressOf window.SaveButton.PerformClick, "OK"))
+            Assert.Equal({"Alien|1979|1:57:00|3D1080p|False||8.6|93%", "Heat|1995|2:00:00|720p|False|||"}, StoredMovies())
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub NumberOfMovies_CountsTheMoviesAndNotTheBlankRecord()
         NewDatabase(Zulu, Alien)
         Using window As Movie_SK = OpenMainWindow()
