@@ -339,11 +339,11 @@ Public Class Movie_SK
 
     End Sub
 
-    Private Sub AboutMovieSKToolStripMenuItem_Cleck(sender As Object, e As EventArgs) Handles AboutMovieSKToolStripMenuItem.Click
+    Private Sub AboutMovieSKToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AboutMovieSKToolStripMenuItem.Click
         AboutBox.Show()
     End Sub
 
-    Private Sub viewhelptoolstripmenuitem_click(sender As Object, e As EventArgs) Handles ViewHelpToolStripMenuItem.Click
+    Private Sub ViewHelpToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ViewHelpToolStripMenuItem.Click
         Help.Show()
     End Sub
 
