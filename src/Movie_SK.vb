@@ -99,9 +99,8 @@ Public Class Movie_SK
     End Sub
 
     Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
-        ' AbortRetryIgnore (2) plus OkCancel (1) adds up to 3, which is YesNoCancel, so the result
-        ' is checked against Yes and No, and Cancel leaves the form open.
-        Dim result As Integer = MsgBox("Do you want to Save your work?                                                                ", MsgBoxStyle.AbortRetryIgnore + MsgBoxStyle.OkCancel + MsgBoxStyle.Question, "Movie SK")
+        ' The result is checked against Yes and No, and Cancel leaves the form open.
+        Dim result As MsgBoxResult = MsgBox("Do you want to Save your work?                                                                ", MsgBoxStyle.YesNoCancel + MsgBoxStyle.Question, "Movie SK")
         If result = MsgBoxResult.Yes Then
 
             ' The form closes only when the save succeeded, so that the user can check the boxes.
