@@ -1,6 +1,5 @@
 Public Class Movie_SK
     Dim Count As Integer
-    Dim form1 As Object
 
     Private Sub Movie_SK_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.Movie_SKTableAdapter.Fill(Me.Movie_SKDataSet.Movie_SK)
@@ -366,7 +365,6 @@ Public Class Movie_SK
     ''' its end rather than replacing it.
     ''' </summary>
     Private Sub SaveFileDialogExport_FileOk(sender As Object, e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialogExport.FileOk
-        Dim filename As String = SaveFileDialogExport.FileName
         Dim sw As New System.IO.StreamWriter(SaveFileDialogExport.FileName, True)
 
         sw.WriteLine("")
